@@ -91,24 +91,22 @@ Partial Class roomsForm
         Me.BedCodeTextBox.Name = "BedCodeTextBox"
         Me.BedCodeTextBox.Size = New System.Drawing.Size(104, 20)
         Me.BedCodeTextBox.TabIndex = 4
-        Me.JacuzziCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.RoomsBindingSource, "Jacuzzi", True))
+        Me.JacuzziCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RoomsBindingSource, "Jacuzzi", True))
         Me.JacuzziCheckBox.Location = New System.Drawing.Point(95, 65)
         Me.JacuzziCheckBox.Name = "JacuzziCheckBox"
         Me.JacuzziCheckBox.Size = New System.Drawing.Size(104, 24)
         Me.JacuzziCheckBox.TabIndex = 6
-        Me.Private_AccessCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.RoomsBindingSource, "Private Access", True))
+        Me.Private_AccessCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RoomsBindingSource, "Private Access", True))
         Me.Private_AccessCheckBox.Location = New System.Drawing.Point(95, 95)
         Me.Private_AccessCheckBox.Name = "Private_AccessCheckBox"
         Me.Private_AccessCheckBox.Size = New System.Drawing.Size(104, 24)
         Me.Private_AccessCheckBox.TabIndex = 8
-        Me.FireplaceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.RoomsBindingSource, "Fireplace", True))
+        Me.FireplaceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.RoomsBindingSource, "Fireplace", True))
         Me.FireplaceCheckBox.Location = New System.Drawing.Point(95, 125)
         Me.FireplaceCheckBox.Name = "FireplaceCheckBox"
         Me.FireplaceCheckBox.Size = New System.Drawing.Size(104, 24)
         Me.FireplaceCheckBox.TabIndex = 10
         Me.RoomComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RoomsBindingSource, "Room", True, System.Windows.Forms.DataSourceUpdateMode.Never))
-        Me.RoomComboBox.DataBindings.Add(New System.Windows.Forms.Binding("DataSource", Me.RoomsBindingSource, "Room", True, System.Windows.Forms.DataSourceUpdateMode.Never))
-        Me.RoomComboBox.DataBindings.Add(New System.Windows.Forms.Binding("ValueMember", Me.RoomsBindingSource, "Room", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.RoomComboBox.DataSource = Me.RoomsBindingSource
         Me.RoomComboBox.DisplayMember = "RoomAndBed"
         Me.RoomComboBox.FormattingEnabled = True

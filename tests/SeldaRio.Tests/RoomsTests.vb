@@ -26,6 +26,23 @@ Public Class RoomsTests
     End Sub
 
     <Fact>
+    Public Sub PickingARoomShowsItsValues()
+        Using form As New SeldaRio.roomsForm()
+            form.Show()
+            Assert.True(form.JacuzziCheckBox.Checked)
+            Dim rooms As String() = form.RoomComboBox.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("Room"))).ToArray()
+            form.RoomComboBox.SelectedIndex = Array.IndexOf(rooms, "102")
+            Assert.Equal("102", CType(form.RoomsBindingSource.Current, DataRowView)("Room"))
+            Assert.Equal("102 Q", form.RoomComboBox.GetItemText(form.RoomComboBox.SelectedItem))
+            Assert.Equal("Q", form.BedCodeTextBox.Text)
+            Assert.False(form.JacuzziCheckBox.Checked)
+            Assert.True(form.Private_AccessCheckBox.Checked)
+            Assert.False(form.FireplaceCheckBox.Checked)
+            Assert.Equal("Q102", form.CodeRoomTextBox.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ToRoomsSPShowsTheRoomsOfTheStoredProcedure()
         Using form As New SeldaRio.roomsForm()
             form.Show()
