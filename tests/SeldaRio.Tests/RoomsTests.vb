@@ -1,7 +1,7 @@
 ' Needs the SQL Server stand-in running with Cottages.sql on the port of the program's app.config (see README).
 Public Class RoomsTests
 
-    ' Mono's settings provider reads the test host's config, not this one: hand My.Settings the program's setting.
+    ' Under the test host, My.Settings doesn't read this config (seen under Mono): hand it the program's setting.
     Public Sub New()
         Dim settings = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/SeldaRio.My.MySettings"), Configuration.ClientSettingsSection)
         SeldaRio.My.MySettings.Default("CottagesConnectionString") = settings.Settings.Get("CottagesConnectionString").Value.ValueXml.InnerText
