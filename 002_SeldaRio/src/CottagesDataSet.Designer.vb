@@ -32,9 +32,6 @@ Public Class CottagesDataSet
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitClass()
         Me.DataSetName = "CottagesDataSet"
-        Me.Prefix = ""
-        Me.Namespace = "http://tempuri.org/CottagesDataSet.xsd"
-        Me.EnforceConstraints = true
         Me.tableRooms = New RoomsDataTable()
         MyBase.Tables.Add(Me.tableRooms)
     End Sub
@@ -91,7 +88,6 @@ Public Class CottagesDataSet
             Me.columnRoom.Unique = true
             Me.columnRoom.MaxLength = 10
             Me.columnBedCode.MaxLength = 1
-            Me.columnCodeRoom.ReadOnly = true
         End Sub
     End Class
 End Class

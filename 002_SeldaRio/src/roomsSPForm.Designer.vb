@@ -31,7 +31,6 @@ Partial Class roomsSPForm
         Me.StoredProcedure1BindingSource.DataSource = Me.CottagesDataSet1
         Me.StoredProcedure1TableAdapter.ClearBeforeFill = True
         Me.StoredProcedure1DataGridView.AllowUserToAddRows = False
-        Me.StoredProcedure1DataGridView.AutoGenerateColumns = True
         Me.StoredProcedure1DataGridView.DataSource = Me.StoredProcedure1BindingSource
         Me.StoredProcedure1DataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StoredProcedure1DataGridView.Location = New System.Drawing.Point(0, 0)

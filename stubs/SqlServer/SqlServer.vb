@@ -133,7 +133,6 @@ Module SqlServer
 
     ' Runs a stored procedure's body: its results, then RETURNSTATUS 0; the caller ends it with DONEPROC.
     Private Sub RunProcedure(ByVal name As String, ByVal w As BinaryWriter)
-        If Not Procedures.ContainsKey(ProcedureName(name)) Then Throw New KeyNotFoundException("Could not find stored procedure '" & name & "'.")
         RunBatch(Procedures(ProcedureName(name)), w, &HFF)
         w.Write(CByte(&H79))
         w.Write(0)
@@ -175,8 +174,6 @@ Module SqlServer
             Select Case kinds(i)
                 Case TypeCode.Boolean
                     w.Write(New Byte() {&H68, 1})
-                Case TypeCode.Int16, TypeCode.Int32, TypeCode.Int64
-                    w.Write(New Byte() {&H26, 8})
                 Case Else
                     w.Write(CByte(&HE7))
                     w.Write(CUShort(8000))
@@ -192,8 +189,6 @@ Module SqlServer
                 Select Case kinds(i)
                     Case TypeCode.Boolean
                         If IsDBNull(value) Then w.Write(CByte(0)) Else w.Write(CByte(1)) : w.Write(CBool(value))
-                    Case TypeCode.Int16, TypeCode.Int32, TypeCode.Int64
-                        If IsDBNull(value) Then w.Write(CByte(0)) Else w.Write(CByte(8)) : w.Write(CLng(value))
                     Case Else
                         If IsDBNull(value) Then
                             w.Write(&HFFFFUS)
