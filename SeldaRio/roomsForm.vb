@@ -1,5 +1,5 @@
 Public Class roomsForm
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub roomsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Rooms is cleared first, so reloading never duplicates rows.
         Me.RoomsTableAdapter.Fill(Me.CottagesDataSet.Rooms)
 
@@ -11,7 +11,7 @@ Public Class roomsForm
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Modal: this form stays blocked until the rooms screen closes.
+        ' Modal: this form stays blocked until the Rooms SP screen closes.
         roomsSPForm.ShowDialog()
     End Sub
 End Class
