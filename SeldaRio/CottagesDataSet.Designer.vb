@@ -83,11 +83,6 @@ Public Class CottagesDataSet
             MyBase.Columns.Add(Me.columnRoomAndBed)
             Me.columnCodeRoom = New Global.System.Data.DataColumn("CodeRoom", GetType(String), "BedCode + Room", Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodeRoom)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRoom}, true))
-            Me.columnRoom.AllowDBNull = false
-            Me.columnRoom.Unique = true
-            Me.columnRoom.MaxLength = 10
-            Me.columnBedCode.MaxLength = 1
         End Sub
     End Class
 End Class

@@ -6,7 +6,7 @@ Module SqlServer
 
     Private ReadOnly Database As New SqliteConnection("Data Source=:memory:")
 
-    ' Body of each CREATE PROCEDURE, by name without dbo. and brackets; run for an RPC call.
+    ' Body of each CREATE PROCEDURE, by name without dbo.; run for an RPC call.
     Private ReadOnly Procedures As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
     Private ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
@@ -133,7 +133,7 @@ Module SqlServer
 
     ' Runs a stored procedure's body: its results, then RETURNSTATUS 0; the caller ends it with DONEPROC.
     Private Sub RunProcedure(ByVal name As String, ByVal w As BinaryWriter)
-        RunBatch(Procedures(ProcedureName(name)), w, &HFF)
+        RunBatch(Procedures(ToSqlite(name)), w, &HFF)
         w.Write(CByte(&H79))
         w.Write(0)
     End Sub
@@ -142,7 +142,7 @@ Module SqlServer
     Private Sub RunBatch(ByVal sql As String, ByVal w As BinaryWriter, ByVal doneToken As Byte)
         Dim procedure As Match = Regex.Match(sql, "^\s*CREATE\s+PROC(EDURE)?\s+(\S+)\s+AS\s+(.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         If procedure.Success Then
-            Procedures(ProcedureName(procedure.Groups(2).Value)) = procedure.Groups(3).Value
+            Procedures(ToSqlite(procedure.Groups(2).Value)) = procedure.Groups(3).Value
             Return
         End If
         SyncLock Database
@@ -157,10 +157,6 @@ Module SqlServer
     ' T-SQL to SQLite: drops the dbo. prefix and turns + between strings into ||, outside string literals.
     Private Function ToSqlite(ByVal sql As String) As String
         Return Regex.Replace(sql, "'[^']*'|\bdbo\.|\+", Function(m) If(m.Value = "+", "||", If(m.Value.StartsWith("'"), m.Value, "")), RegexOptions.IgnoreCase)
-    End Function
-
-    Private Function ProcedureName(ByVal name As String) As String
-        Return ToSqlite(name.Replace("[", "").Replace("]", ""))
     End Function
 
     Private Sub WriteResult(ByVal reader As SqliteDataReader, ByVal w As BinaryWriter, ByVal doneToken As Byte)
